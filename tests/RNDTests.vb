@@ -1,0 +1,106 @@
+Imports System.IO
+Imports RandomGenerator
+
+Public Class RNDTests
+
+    Private Shared Function ShowForm() As RND
+        Dim f As New RND
+        f.Show()
+        Return f
+    End Function
+
+    ''' <summary>Closes the Open or Save dialog once it is up; the job then reads the FileName the test set.</summary>
+    Private Shared Sub CloseDialogSoon(f As RND)
+        Dim t As New Timer With {.Interval = 300}
+        AddHandler t.Tick, Sub()
+                               For Each other As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                   If other IsNot f Then t.Stop() : other.Close()
+                               Next
+                           End Sub
+        t.Start()
+    End Sub
+
+    <Fact>
+    Public Sub AddPutsOneCodeInTheList()
+        Using f = ShowForm()
+            f.tbValue.Text = "7"
+            f.btnAdd.PerformClick()
+            f.btnAdd.PerformClick()
+
+            Assert.Equal(1, f.lbResult.Items.Count)
+            Dim parts = f.lbResult.Items(0).ToString().Split(":"c, ";"c)
+            Assert.Equal("0007", parts(0))
+            Assert.InRange(CInt(parts(1)), 0, 50)
+            Assert.Matches("^ Group [12]$", parts(2))
+            Assert.Equal("", f.tbValue.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DivideBySplitsAtTheMidpointOrByEvenOdd()
+        Using f = ShowForm()
+            Assert.Equal("Group 1", f.ParseValue(25))
+            Assert.Equal("Group 2", f.ParseValue(26))
+            f.rbEvenOdd.Checked = True
+            Assert.Equal("Group 2", f.ParseValue(24))
+            Assert.Equal("Group 1", f.ParseValue(27))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ModeEnablesOnePanel()
+        Using f = ShowForm()
+            f.rbFile.Checked = True
+            Assert.True(f.pFile.Enabled)
+            Assert.False(f.pSingle.Enabled)
+            f.rbSingle.Checked = True
+            Assert.False(f.pFile.Enabled)
+            Assert.True(f.pSingle.Enabled)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LoadFileAddsEachCodeInOrder()
+        Dim path = IO.Path.GetTempFileName()
+        File.WriteAllLines(path, {"12", "", "abc", "3"})
+        Using f = ShowForm()
+            f.rbFile.Checked = True
+            f.ofdTXTFile.FileName = path
+            CloseDialogSoon(f)
+            f.btnLoad.PerformClick()
+
+            Assert.Equal(2, f.lbResult.Items.Count)
+            Assert.StartsWith("0012: ", f.lbResult.Items(0).ToString())
+            Assert.StartsWith("0003: ", f.lbResult.Items(1).ToString())
+        End Using
+        File.Delete(path)
+    End Sub
+
+    <Fact>
+    Public Sub ExportWritesTheListAndAppends()
+        Dim path = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString() & ".txt")
+        Using f = ShowForm()
+            f.lbResult.Items.AddRange({"0001: 4; Group 1", "0002: 40; Group 2"})
+            f.sfdSaveResult.FileName = path
+            CloseDialogSoon(f)
+            f.bExport.PerformClick()
+            Assert.Equal({"0001: 4; Group 1", "0002: 40; Group 2"}, File.ReadAllLines(path))
+
+            f.sfdSaveResult.FileName = path
+            CloseDialogSoon(f)
+            f.bExport.PerformClick()
+            Assert.Equal(4, File.ReadAllLines(path).Length)
+        End Using
+        File.Delete(path)
+    End Sub
+
+    <Fact>
+    Public Sub ClearEmptiesTheList()
+        Using f = ShowForm()
+            f.lbResult.Items.Add("0001: 4; Group 1")
+            f.bClear.PerformClick()
+            Assert.Empty(f.lbResult.Items)
+        End Using
+    End Sub
+
+End Class

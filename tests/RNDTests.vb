@@ -9,12 +9,16 @@ Public Class RNDTests
         Return f
     End Function
 
-    ''' <summary>Closes the Open or Save dialog once it is up; the job then reads the FileName the test set.</summary>
-    Private Shared Sub CloseDialogSoon(f As RND)
+    ''' <summary>Presses the Open or Save dialog's own OK or Cancel button once it is up; on OK the job reads the FileName the test set.</summary>
+    Private Shared Sub CloseDialogSoon(f As RND, result As DialogResult)
         Dim t As New Timer With {.Interval = 300}
         AddHandler t.Tick, Sub()
                                For Each other As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                   If other IsNot f Then t.Stop() : other.Close()
+                                   If other IsNot f Then
+                                       t.Stop()
+                                       Dim button = If(result = DialogResult.OK, other.AcceptButton, other.CancelButton)
+                                       button.PerformClick()
+                                   End If
                                Next
                            End Sub
         t.Start()
@@ -33,6 +37,11 @@ Public Class RNDTests
             Assert.InRange(CInt(parts(1)), 0, 50)
             Assert.Matches("^ Group [12]$", parts(2))
             Assert.Equal("", f.tbValue.Text)
+
+            f.nRangeFrom.Value = 60
+            f.tbValue.Text = "8"
+            f.btnAdd.PerformClick()
+            Assert.InRange(CInt(f.lbResult.Items(1).ToString().Split(":"c, ";"c)(1)), 50, 60)
         End Using
     End Sub
 
@@ -66,7 +75,12 @@ Public Class RNDTests
         Using f = ShowForm()
             f.rbFile.Checked = True
             f.ofdTXTFile.FileName = path
-            CloseDialogSoon(f)
+            CloseDialogSoon(f, DialogResult.Cancel)
+            f.btnLoad.PerformClick()
+            Assert.Empty(f.lbResult.Items)
+
+            f.ofdTXTFile.FileName = path
+            CloseDialogSoon(f, DialogResult.OK)
             f.btnLoad.PerformClick()
 
             Assert.Equal(2, f.lbResult.Items.Count)
@@ -82,12 +96,17 @@ Public Class RNDTests
         Using f = ShowForm()
             f.lbResult.Items.AddRange({"0001: 4; Group 1", "0002: 40; Group 2"})
             f.sfdSaveResult.FileName = path
-            CloseDialogSoon(f)
+            CloseDialogSoon(f, DialogResult.Cancel)
+            f.bExport.PerformClick()
+            Assert.False(File.Exists(path))
+
+            f.sfdSaveResult.FileName = path
+            CloseDialogSoon(f, DialogResult.OK)
             f.bExport.PerformClick()
             Assert.Equal({"0001: 4; Group 1", "0002: 40; Group 2"}, File.ReadAllLines(path))
 
             f.sfdSaveResult.FileName = path
-            CloseDialogSoon(f)
+            CloseDialogSoon(f, DialogResult.OK)
             f.bExport.PerformClick()
             Assert.Equal(4, File.ReadAllLines(path).Length)
         End Using

@@ -48,11 +48,11 @@ Public Class RNDTests
     <Fact>
     Public Sub DivideBySplitsAtTheMidpointOrByEvenOdd()
         Using f = ShowForm()
-            Assert.Equal("Group 1", f.ParseValue(25))
-            Assert.Equal("Group 2", f.ParseValue(26))
+            Assert.Equal("Group 1", f.GetGroup(25))
+            Assert.Equal("Group 2", f.GetGroup(26))
             f.rbEvenOdd.Checked = True
-            Assert.Equal("Group 2", f.ParseValue(24))
-            Assert.Equal("Group 1", f.ParseValue(27))
+            Assert.Equal("Group 2", f.GetGroup(24))
+            Assert.Equal("Group 1", f.GetGroup(27))
         End Using
     End Sub
 
